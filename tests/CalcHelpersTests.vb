@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class CalcHelpersTests
     <Fact>
     Sub CalcLength_IsIntervalsTimesStep()

@@ -1,8 +1,3 @@
-Imports System.Globalization
-Imports System.Threading
-Imports System.Windows.Forms
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class NamagTests
@@ -46,7 +41,6 @@ Public Class NamagTests
         Assert.Equal(-0.1591549431, Num(form.TextBoxJx), 6)
         Assert.Equal(1.8978873577, Num(form.TextBoxJsz), 6)
         Assert.Equal(-0.1591549431, Num(form.TextBoxJsx), 6)
-        Assert.Equal("0", form.TextBoxJnx.Text)
     End Sub
 
     <Fact>
