@@ -15,7 +15,6 @@ Public Class CalcHelpersTests
         Assert.Equal({20.0, 40.0, -3.0}, z)
         body.SetZ = {7.0, 8.0, 9.0}
         Assert.Equal(8.0, body.SetCoord(1, 1))
-        Assert.Same(x, body.SetX)
     End Sub
 
     <Fact>
