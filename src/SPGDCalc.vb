@@ -6,24 +6,22 @@ Public Class SPGDCalc
     'Программы обработки матриц
     'Среднее арифметическое массива
     Public Shared Function SredArif(ByVal Arr1 As Double()) As Double
-        Dim Rez As Double, i As Integer, j As Integer
+        Dim Rez As Double, i As Integer
         Rez = 0
         For i = 0 To Arr1.Length - 1
             Rez = Rez + Arr1(i)
         Next
-        j = Arr1.GetLength(0)
         ' Divides by the element count, so an empty array gives 0 / 0, which is NaN for Double
         ' rather than an error.
         Rez = Rez / Arr1.GetLength(0)
         Return Rez
     End Function
     Public Shared Function Summa(ByVal Arr1 As Double()) As Double
-        Dim Rez As Double, i As Integer, j As Integer
+        Dim Rez As Double, i As Integer
         Rez = 0
         For i = 0 To Arr1.Length - 1
             Rez = Rez + Arr1(i)
         Next
-        j = Arr1.GetLength(0)
         Return Rez
     End Function
 
