@@ -147,7 +147,7 @@ Module DataProcess
     End Sub
     Public Sub DGVWrite(ByVal Arr1 As Double(), ByVal DGV As DataGridView)
         Dim NrowsDGV As Integer = DGV.RowCount, NcolumnsDGV As Integer = DGV.ColumnCount
-        Dim Nrows As Integer = Arr1.GetLength(0), Ncolumns As Integer = 0
+        Dim Nrows As Integer = Arr1.GetLength(0)
         Dim i As Integer
         ' Only column 0 is written; a grid with no columns gets one added first.
         If NcolumnsDGV = 0 Then DGV.Columns.Add("", "")
@@ -162,7 +162,7 @@ Module DataProcess
     End Sub
     Public Sub DGVWriteD(ByVal Arr1 As DateTime(), ByVal DGV As DataGridView)
         Dim NrowsDGV As Integer = DGV.RowCount, NcolumnsDGV As Integer = DGV.ColumnCount
-        Dim Nrows As Integer = Arr1.GetLength(0), Ncolumns As Integer = 0
+        Dim Nrows As Integer = Arr1.GetLength(0)
         Dim i As Integer
         If NcolumnsDGV = 0 Then DGV.Columns.Add("", "")
         If Nrows - NrowsDGV > 0 Then
